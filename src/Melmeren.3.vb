@@ -7,7 +7,6 @@ Partial Public Class Melmeren
 
     ' ----------------------------------------Protocol Stuff  --------------------------------------
 
-    Private Declare Function timeGetTime Lib "winmm.dll" Alias "timeGetTime" () As Long
 
 
     ''' <summary>

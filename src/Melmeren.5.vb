@@ -12,7 +12,6 @@ Partial Public Class Melmeren
   '-------------------------------------------------------------
   '               CREATED FOR HIGH RES TIMER
   '-------------------------------------------------------------
-  Private Declare Function timeGetTime Lib "winmm.dll" () As Long
   '-------------------------------------------------------------
 
   Public Function CurrentTime() As Long
