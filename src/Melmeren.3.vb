@@ -77,7 +77,6 @@ Partial Public Class Melmeren
         FileClose(3)
         FileClose(4)
         Me.Close()
-        End
 
     End Sub
 
