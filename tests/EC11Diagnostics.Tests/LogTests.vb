@@ -1,0 +1,86 @@
+Imports System.IO
+
+Public Class LogTests
+
+    Private Shared Function NewCsvPath() As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
+    End Function
+
+    Private Shared Function ListLines() As String()
+        Return Ui(Function() Form.lstWarningShutdownRecords.Items.Cast(Of String).ToArray())
+    End Function
+
+    <Fact>
+    Public Sub DataLogWritesTheEngineGroupHeaderAndARowAFrame()
+        Dim log As String = NewCsvPath()
+        StartSession()
+        Send(175, 12)
+        Send(187, 71425237)
+        Send(166, 1)
+        Post(Form.StartLoggingToolStripMenuItem2)
+        SaveAs(log)
+        WaitFor(Function() Form.datalogIndicator.Text = "Data Logging")
+        Send(23, 139)
+        Ui(Sub() Form.FinishLoggingToolStripMenuItem2.PerformClick())
+
+        Dim lines As String() = File.ReadAllLines(log)
+        Dim header As Integer = Array.FindIndex(lines, Function(line) line.StartsWith("""Log Time (ms)"""))
+        Assert.Contains("""Pulse Width 3 (us)"",""Current Stepper Pos.""", lines(header))
+        Assert.Equal("""13.9""", lines.Last().Split(","c)(14))
+        Assert.Equal("Not Data Logging", Ui(Function() Form.datalogIndicator.Text))
+        FinishSession()
+    End Sub
+
+    <Fact>
+    Public Sub DisplayRefusesOutsideIdleOrShutdownElseShowsTheNoRecordsLine()
+        StartSession()
+        ShowWarningsTab()
+        Send(172, 2)
+        Post(Form.btnDisplayWarningShutdownLog)
+        Assert.Equal("Engine Control must be in the Idle State or Shutdown State to Display the Warning and Shutdown Log",
+                     Answer(DialogResult.OK))
+        Send(172, 3)
+        Send(33, 0)
+        Ui(Sub() Form.btnDisplayWarningShutdownLog.PerformClick())
+        Assert.Equal({" There are no Warning and Shutdown Records to Display"}, ListLines())
+        FinishSession()
+    End Sub
+
+    <Fact>
+    Public Sub ClearAsksFirstThenEmptiesTheList()
+        StartSession()
+        ShowWarningsTab()
+        Send(172, 0)
+        Send(33, 0)
+        Ui(Sub() Form.btnDisplayWarningShutdownLog.PerformClick())
+        Post(Form.btnClearWarningShutdownDisplay)
+        Assert.Equal("Are you sure you want to clear the Warning and Shutdown Log Display?", Answer(DialogResult.Cancel))
+        Assert.Single(ListLines())
+        Post(Form.btnClearWarningShutdownDisplay)
+        Answer(DialogResult.OK)
+        Assert.Empty(ListLines())
+        FinishSession()
+    End Sub
+
+    <Fact>
+    Public Sub SaveNeedsTheLogDisplayedThenWritesTheHeaderAndTheLines()
+        Dim saved As String = NewCsvPath()
+        StartSession()
+        ShowWarningsTab()
+        Ui(Sub() Form.lstWarningShutdownRecords.Items.Clear())
+        Send(172, 0)
+        Post(Form.btnSaveWarningShutdownLog)
+        Assert.Equal("You must populate the Warnings and Shutdowns Log by Clicking on the Display the Log Button before saving.",
+                     Answer(DialogResult.OK))
+        Send(33, 0)
+        Ui(Sub() Form.btnDisplayWarningShutdownLog.PerformClick())
+        Post(Form.btnSaveWarningShutdownLog)
+        SaveAs(saved)
+
+        Dim lines As String() = Ui(Function() File.ReadAllLines(saved))
+        Assert.Equal(""" Melmeren Corporation - EC11 Diagnostics""", lines.First())
+        Assert.Equal(""" There are no Warning and Shutdown Records to Display""", lines.Last())
+        FinishSession()
+    End Sub
+
+End Class
