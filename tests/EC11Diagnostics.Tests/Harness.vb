@@ -79,12 +79,8 @@ Module Harness
     End Function
 
     ''' <summary>Clicks without waiting, for what stays on the stack: a session, a modal dialog.</summary>
-    Public Sub Post(ByVal item As ToolStripItem)
-        Form.BeginInvoke(New Action(AddressOf item.PerformClick))
-    End Sub
-
-    Public Sub Post(ByVal button As Button)
-        Form.BeginInvoke(New Action(AddressOf button.PerformClick))
+    Public Sub Post(ByVal click As Action)
+        Form.BeginInvoke(click)
     End Sub
 
     ''' <summary>Waits, looking on the window's thread, until read gives something.</summary>
@@ -124,7 +120,7 @@ Module Harness
         If Ui(Function() Form.SerialPort1.IsOpen) Then FinishSession()
         Ui(Sub() Form.ListBox1.SelectedItem = PortName)
         Forget()
-        Post(Form.StartCommCtrlSToolStripMenuItem2)
+        Post(AddressOf Form.StartCommCtrlSToolStripMenuItem2.PerformClick)
         WaitToHear(StartByte)
     End Sub
 

@@ -20,10 +20,10 @@ Public Class StartTests
     <Fact>
     Public Sub StartCommRefusesWithNoPortSelectedOrListed()
         Ui(Sub() Form.ListBox1.ClearSelected())
-        Post(Form.StartCommCtrlSToolStripMenuItem2)
+        Post(AddressOf Form.StartCommCtrlSToolStripMenuItem2.PerformClick)
         Assert.Equal("You must select the active COM Ports before you can Start Communicating", Answer(DialogResult.OK))
         Ui(Sub() Form.ListBox1.Items.Clear())
-        Post(Form.StartCommCtrlSToolStripMenuItem2)
+        Post(AddressOf Form.StartCommCtrlSToolStripMenuItem2.PerformClick)
         Assert.Equal("You must detect the active COM Ports before you can Start Communicating", Answer(DialogResult.OK))
         Assert.False(Ui(Function() Form.SerialPort1.IsOpen))
         Ui(Sub() Form.DetectCommPortToolStripMenuItem2.PerformClick())
@@ -40,7 +40,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub ExitAnsweredNoLeavesTheProgramRunning()
-        Post(Form.ExitCtrlXToolStripMenuItem1)
+        Post(AddressOf Form.ExitCtrlXToolStripMenuItem1.PerformClick)
         Assert.Equal("Are you sure that you want to close the program?", Answer(DialogResult.No))
         Assert.True(Ui(Function() Form.Visible AndAlso Not Form.IsDisposed))
     End Sub
