@@ -359,12 +359,10 @@ Partial Public Class Melmeren
             ' Exactly 6 bytes are read. This branch therefore matches whole frames only while
             ' ReceivedBytesThreshold is 6.
             SerialPort1.Read(sData, 0, 6)
+            sDataReceived(sData)
         Else
             SerialPort1.DiscardInBuffer()
         End If
-        ' This call is made in both branches. After a discard it receives whatever sData held from
-        ' the last successful read.
-        sDataReceived(sData)
 
     End Sub
 

@@ -94,10 +94,14 @@ Module Harness
         Loop
     End Function
 
+    ''' <summary>The message box on show, if any.</summary>
+    Public Function MessageBox() As Form
+        Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible)
+    End Function
+
     ''' <summary>Answers the modal message box and returns its message.</summary>
     Public Function Answer(ByVal result As DialogResult) As String
-        Dim box As Form = WaitFor(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(
-                                      Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible))
+        Dim box As Form = WaitFor(AddressOf MessageBox)
         Return Ui(Function()
                       box.DialogResult = result
                       Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))

@@ -22,12 +22,16 @@ Public Class ReadoutTests
     End Sub
 
     <Fact>
-    Public Sub AnEcuSoftwareVersionOtherThan12EndsTheSession()
+    Public Sub AnEcuSoftwareVersionOtherThan12ShowsTheMessageOnceAndEndsTheSession()
         StartSession()
         Send(175, 11)
+        ' The unit goes on sending while the message is up; the bytes reach the port run together.
+        SendRaw(169, 60, 0, 0, 0, 0, 169, 60, 0, 0, 0, 0)
         Assert.Equal("This version of Interface software is not compatable with the loaded version of ECU software",
                      Answer(DialogResult.OK))
         WaitFor(Function() Not Form.SerialPort1.IsOpen)
+        Threading.Thread.Sleep(500)
+        Assert.Null(Ui(AddressOf MessageBox))
         Assert.Equal("Not Communicating", Ui(Function() Form.comIndicator.Text))
     End Sub
 
