@@ -27,7 +27,7 @@ Public Class CommunicationsTests
         WaitFor(Function() Form.lstWarningShutdownRecords.Items.Count = 2)
         Assert.Equal({" SHUTDOWN OVERSPEED - at: 5 Hours and 0 Minutes",
                       " SHUTDOWN OVERCRANK TIMEOUT - at: 2 Hours and 5 Minutes"},
-                     Ui(Function() Form.lstWarningShutdownRecords.Items.Cast(Of String).ToArray()))
+                     ListLines())
         FinishSession()
     End Sub
 

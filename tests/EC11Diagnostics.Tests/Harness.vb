@@ -132,6 +132,11 @@ Module Harness
         Ui(Sub() Form.TabControl1.SelectedTab = Form.TabPage5)
     End Sub
 
+    ''' <summary>The lines of the Warnings/Shutdowns list.</summary>
+    Public Function ListLines() As String()
+        Return Ui(Function() Form.lstWarningShutdownRecords.Items.Cast(Of String).ToArray())
+    End Function
+
     Public Sub FinishSession()
         Ui(Sub() Form.FinishCommCtrlFToolStripMenuItem2.PerformClick())
         WaitFor(Function() Not Form.SerialPort1.IsOpen)

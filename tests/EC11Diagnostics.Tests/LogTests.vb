@@ -6,10 +6,6 @@ Public Class LogTests
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
     End Function
 
-    Private Shared Function ListLines() As String()
-        Return Ui(Function() Form.lstWarningShutdownRecords.Items.Cast(Of String).ToArray())
-    End Function
-
     <Fact>
     Public Sub DataLogWritesTheEngineGroupHeaderAndARowAFrame()
         Dim log As String = NewCsvPath()
