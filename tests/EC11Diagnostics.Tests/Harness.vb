@@ -95,13 +95,13 @@ Module Harness
     End Function
 
     ''' <summary>The message box on show, if any.</summary>
-    Public Function MessageBox() As Form
+    Public Function ShownMessageBox() As Form
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible)
     End Function
 
     ''' <summary>Answers the modal message box and returns its message.</summary>
     Public Function Answer(ByVal result As DialogResult) As String
-        Dim box As Form = WaitFor(AddressOf MessageBox)
+        Dim box As Form = WaitFor(AddressOf ShownMessageBox)
         Return Ui(Function()
                       box.DialogResult = result
                       Return CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))

@@ -31,7 +31,7 @@ Public Class ReadoutTests
                      Answer(DialogResult.OK))
         WaitFor(Function() Not Form.SerialPort1.IsOpen)
         Threading.Thread.Sleep(500)
-        Assert.Null(Ui(AddressOf MessageBox))
+        Assert.Null(Ui(AddressOf ShownMessageBox))
         Assert.Equal("Not Communicating", Ui(Function() Form.comIndicator.Text))
     End Sub
 
