@@ -54,7 +54,8 @@ Public Class LogTests
         Assert.Single(ListLines())
         Post(AddressOf Form.btnClearWarningShutdownDisplay.PerformClick)
         Answer(DialogResult.OK)
-        Assert.Empty(ListLines())
+        ' The click clears the list once the box has closed, after Answer has returned.
+        WaitFor(Function() ListLines().Length = 0)
         FinishSession()
     End Sub
 
