@@ -64,7 +64,8 @@ Module Harness
             End Sub)
         ui.IsBackground = True
         ui.Start()
-        shown.WaitOne()
+        ' A window thread that fails, as when the X display can't be opened, ends without a word.
+        If Not shown.WaitOne(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("The window did not open: is the X display up?")
         ListedAtStart = listed
         Return window
     End Function
