@@ -77,13 +77,13 @@ Partial Public Class Melmeren
     ''' or clearing DTR or RTS; nCid is the handle of the open comm device and nFunc selects the
     ''' function.
     ''' </summary>
-    Private Declare Function EscapeCommFunction Lib "kernel32" (ByVal nCid As Long, ByVal nFunc As Long) As Long
+    Private Declare Function EscapeCommFunction Lib "kernel32" (ByVal nCid As IntPtr, ByVal nFunc As Integer) As Integer
     ''' <summary>
     ''' timeGetTime returns milliseconds since Windows started as an unsigned 32-bit count, so it
     ''' wraps to zero after 2^32 ms, about 49.7 days; elapsed times worked out from it must allow
     ''' for that wrap.
     ''' </summary>
-    Private Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Private Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 
 #End Region
 
