@@ -111,7 +111,13 @@ Partial Public Class Melmeren
         End If
         SerialPort1.Encoding = newCode
         SerialPort1.PortName = ListBox1.SelectedItem
-        SerialPort1.Open()
+        ' A port in use, or unplugged since Detect, can't be opened. The window then stays idle.
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         ' One character is sent right after opening. Input already buffered is then dropped, so
         ' reads in this session start from a clean buffer.
         SerialPort1.Write(Chr(173))

@@ -25,6 +25,11 @@ Public Class StartTests
         Ui(Sub() Form.ListBox1.Items.Clear())
         Post(AddressOf Form.StartCommCtrlSToolStripMenuItem2.PerformClick)
         Assert.Equal("You must detect the active COM Ports before you can Start Communicating", Answer(DialogResult.OK))
+        ' A port listed by Detect and unplugged since.
+        Ui(Sub() Form.ListBox1.SelectedIndex = Form.ListBox1.Items.Add("/dev/ttyUSB_unplugged"))
+        Post(AddressOf Form.StartCommCtrlSToolStripMenuItem2.PerformClick)
+        Assert.Contains("/dev/ttyUSB_unplugged", Answer(DialogResult.OK))
+        Assert.True(Ui(Function() Form.StartCommCtrlSToolStripMenuItem2.Enabled))
         Assert.False(Ui(Function() Form.SerialPort1.IsOpen))
         Ui(Sub() Form.DetectCommPortToolStripMenuItem2.PerformClick())
     End Sub
