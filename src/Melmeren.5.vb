@@ -185,9 +185,16 @@ Partial Public Class Melmeren
     Exit Sub
 
 FileError:
-    ' Error 32755 ends the save quietly. Any other error shows a generic message.
-    If Err.Number = 32755 Then Exit Sub
-    MsgBox("File Error")
+    ' Error 32755 ends the save quietly. Any other error shows a generic message. Either way the
+    ' flag is cleared and file 4 closed, so a later save can open it again.
+    saveWarningShutdownLog = False
+    If Err.Number <> 32755 Then MsgBox("File Error")
+    ' A close that can't write out what a failed write left fails, and under Mono the number stays
+    ' open until a second close.
+    On Error GoTo -1
+    On Error Resume Next
+    FileClose(4)
+    FileClose(4)
 
   End Sub
 
@@ -375,9 +382,15 @@ FileError:
     Exit Sub
 
 FileError:
-    ' Error 32755 is ignored as in the log save. Any other error shows a generic message.
-    If Err.Number = 32755 Then Exit Sub
-    MsgBox("File Error")
+    ' Error 32755 is ignored as in the log save. Any other error shows a generic message. Either
+    ' way logging is off and file 3 closed, so Start Logging can open it again.
+    RecordData = False
+    If Err.Number <> 32755 Then MsgBox("File Error")
+    ' Closed twice, as in the log save.
+    On Error GoTo -1
+    On Error Resume Next
+    FileClose(3)
+    FileClose(3)
 
   End Sub
 
@@ -386,6 +399,10 @@ FileError:
     ' RecordData is cleared before the file is closed, so it is never True here while file 3 is
     ' closed.
     RecordData = False
+    ' On a full disk the close can't write out the last row and fails. The log is closed all the
+    ' same, with a second close as after a failed log start.
+    On Error Resume Next
+    FileClose(3)
     FileClose(3)
 
     Me.StartLoggingToolStripMenuItem2.Enabled = True
