@@ -180,7 +180,7 @@ Partial Public Class Melmeren
                     txtNumRecordsInLog.Text = Val(warningShutdownRecordCount) 'Display Data
                 Case 37    'Calculated System Lambda Value
                     If IsNumeric(Lambda) = True Then
-                        If Val(Lambda) * 100 <> dataValue Then
+                        If Val(Lambda) * 1000 <> dataValue Then
                             ' 65532–65535 are status words, not readings, so they must be tested
                             ' before the value is scaled. A reading would otherwise be shown in
                             ' their place.
@@ -913,7 +913,7 @@ Partial Public Class Melmeren
                         lstWarningShutdownRecords.Items.Add(" Warning Low Bat. On Crank Trans. To Idle - at: " + warning_shutdown_hours.ToString + " Hours and " + warning_shutdown_minutes.ToString + " Minutes")
 
                     ElseIf warningShutdownState < 0 Or warningShutdownState > 68 Then
-                        lstWarningShutdownRecords.Items.Add(" warningShutdownState.value - at: " + warning_shutdown_hours.ToString + " Hours and " + warning_shutdown_minutes.ToString + " Minutes")
+                        lstWarningShutdownRecords.Items.Add(" " + warningShutdownState.ToString + " - at: " + warning_shutdown_hours.ToString + " Hours and " + warning_shutdown_minutes.ToString + " Minutes")
                     End If
                 Case 225   'EMS fault state
                     ' The low byte is the fault code. Because Mod 256 always yields 0–255, the
@@ -1188,7 +1188,9 @@ Partial Public Class Melmeren
             If saveWarningShutdownLog = True And SerialIndex = 1 Then
                 ' This runs after every frame while enabled, not only when a record is added. File
                 ' number 4 must already be open.
-                Write(4, lstWarningShutdownRecords)
+                For Each record In lstWarningShutdownRecords.Items
+                    WriteLine(4, record)
+                Next
             End If
 
         End If
