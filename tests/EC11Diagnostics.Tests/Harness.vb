@@ -114,9 +114,10 @@ Module Harness
         Dim part As Func(Of String, Control) = Function(name) GetType(FileDialog).GetField(
             name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Form.SaveCommonDialog)
         WaitFor(Function() part("openSaveButton").Visible)
-        Ui(Sub() part("fileNameComboBox").Text = path)
-        ' Posted, as Save can bring up the overwrite prompt, a modal box.
-        Post(AddressOf CType(part("openSaveButton"), Button).PerformClick)
+        Ui(Sub()
+               part("fileNameComboBox").Text = path
+               CType(part("openSaveButton"), Button).PerformClick()
+           End Sub)
     End Sub
 
     ''' <summary>Selects the test port and starts a session, as a user would.</summary>

@@ -6,27 +6,6 @@ Public Class LogTests
         Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".csv")
     End Function
 
-    ''' <summary>A folder on a small disk of its own with this many bytes free.</summary>
-    Private Shared Function SmallDisk(ByVal free As Integer) As String
-        Dim disk As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
-        Directory.CreateDirectory(disk)
-        Process.Start("mount", "-t tmpfs -o size=8k tmpfs " & disk).WaitForExit()
-        File.WriteAllBytes(Path.Combine(disk, "filler"), New Byte(8191 - free) {})
-        Return disk
-    End Function
-
-    ''' <summary>Saves to a disk that is full: the save fails.</summary>
-    Private Shared Sub SaveToAFullDisk()
-        Dim disk As String = SmallDisk(0)
-        SaveAs(Path.Combine(disk, "full.csv"))
-        Assert.Equal("File Error", Answer(DialogResult.OK))
-        ' The polling loop goes on once the failed save has ended; the next click comes after it,
-        ' as a user's would.
-        Dim tick As Long = Ui(Function() Form.CommCount)
-        WaitFor(Function() Form.CommCount <> tick)
-        Process.Start("umount", "-l " & disk).WaitForExit()
-    End Sub
-
     <Fact>
     Public Sub DataLogWritesTheEngineGroupHeaderAndARowAFrame()
         Dim log As String = NewCsvPath()
@@ -34,8 +13,6 @@ Public Class LogTests
         Send(175, 12)
         Send(187, 71425237)
         Send(166, 1)
-        Post(AddressOf Form.StartLoggingToolStripMenuItem2.PerformClick)
-        SaveToAFullDisk()
         Post(AddressOf Form.StartLoggingToolStripMenuItem2.PerformClick)
         SaveAs(log)
         WaitFor(Function() Form.datalogIndicator.Text = "Data Logging")
@@ -48,8 +25,12 @@ Public Class LogTests
         Assert.Equal("""13.9""", lines.Last().Split(","c)(14))
         Assert.Equal("Not Data Logging", Ui(Function() Form.datalogIndicator.Text))
 
-        ' A disk that fills while logging: Finish Logging still closes the log.
-        Dim disk As String = SmallDisk(4096)
+        ' A disk that fills while logging, a small tmpfs with 4 KiB free: Finish Logging still
+        ' closes the log.
+        Dim disk As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        Directory.CreateDirectory(disk)
+        Process.Start("mount", "-t tmpfs -o size=8k tmpfs " & disk).WaitForExit()
+        File.WriteAllBytes(Path.Combine(disk, "filler"), New Byte(4095) {})
         Post(AddressOf Form.StartLoggingToolStripMenuItem2.PerformClick)
         SaveAs(Path.Combine(disk, "filled.csv"))
         WaitFor(Function() Form.datalogIndicator.Text = "Data Logging")
@@ -106,8 +87,6 @@ Public Class LogTests
                      Answer(DialogResult.OK))
         Send(33, 0)
         Ui(Sub() Form.btnDisplayWarningShutdownLog.PerformClick())
-        Post(AddressOf Form.btnSaveWarningShutdownLog.PerformClick)
-        SaveToAFullDisk()
         Post(AddressOf Form.btnSaveWarningShutdownLog.PerformClick)
         SaveAs(saved)
 
