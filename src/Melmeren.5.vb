@@ -189,8 +189,8 @@ FileError:
     ' flag is cleared and file 4 closed, so a later save can open it again.
     saveWarningShutdownLog = False
     If Err.Number <> 32755 Then MsgBox("File Error")
-    ' A close that can't write out what a failed write left fails, and under Mono the number stays
-    ' open until a second close.
+    ' What the failed write left is still buffered, so the first close fails as well. Under Mono
+    ' the file number then stays taken until a second close.
     On Error GoTo -1
     On Error Resume Next
     FileClose(4)
