@@ -531,7 +531,7 @@ Partial Public Class Melmeren
                     ' Only ECU software version 12 is accepted. The message box is modal. Because
                     ' the receiving thread is held in Invoke, it also waits until the box is
                     ' dismissed.
-                    If dataValue <> 12 Then
+                    If dataValue <> ECU_VERSION Then
                         MsgBox("This version of Interface software is not compatable with the loaded version of ECU software", MsgBoxStyle.OkOnly)
                         ' This only sets the flag. This routine does not close the port.
                         ClosePort = True

@@ -309,7 +309,7 @@ Partial Class Melmeren
         Me.GroupBox10.Controls.Add(Me.FirmwareMajorRev)
         Me.GroupBox10.Controls.Add(Me.FirmwarePartNum)
         Me.GroupBox10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox10.Location = New System.Drawing.Point(17, ECU_VERSION)
+        Me.GroupBox10.Location = New System.Drawing.Point(17, 12)
         Me.GroupBox10.Name = "GroupBox10"
         Me.GroupBox10.Size = New System.Drawing.Size(491, 102)
         Me.GroupBox10.TabIndex = 27
@@ -559,7 +559,7 @@ Partial Class Melmeren
         Me.Label17.Location = New System.Drawing.Point(238, 28)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(75, 13)
-        Me.Label17.TabIndex = ECU_VERSION
+        Me.Label17.TabIndex = 12
         Me.Label17.Text = "Oil Pressure"
         '
         'OilPressure
@@ -918,7 +918,7 @@ Partial Class Melmeren
         Me.Label32.Location = New System.Drawing.Point(11, 27)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(100, 13)
-        Me.Label32.TabIndex = ECU_VERSION
+        Me.Label32.TabIndex = 12
         Me.Label32.Text = "Throttle Position"
         '
         'stepperPositionCnt
@@ -1146,7 +1146,7 @@ Partial Class Melmeren
         Me.GroupBox9.Controls.Add(Me.wbO2HeaterStatus)
         Me.GroupBox9.Controls.Add(Me.Label103)
         Me.GroupBox9.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GroupBox9.Location = New System.Drawing.Point(21, ECU_VERSION)
+        Me.GroupBox9.Location = New System.Drawing.Point(21, 12)
         Me.GroupBox9.Name = "GroupBox9"
         Me.GroupBox9.Size = New System.Drawing.Size(481, 130)
         Me.GroupBox9.TabIndex = 2
@@ -1738,7 +1738,7 @@ Partial Class Melmeren
         Me.accelAmount.Location = New System.Drawing.Point(249, 43)
         Me.accelAmount.Name = "accelAmount"
         Me.accelAmount.Size = New System.Drawing.Size(75, 22)
-        Me.accelAmount.TabIndex = ECU_VERSION
+        Me.accelAmount.TabIndex = 12
         Me.accelAmount.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label120
@@ -1824,7 +1824,7 @@ Partial Class Melmeren
         Me.Label48.Location = New System.Drawing.Point(24, 444)
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(177, 13)
-        Me.Label48.TabIndex = ECU_VERSION
+        Me.Label48.TabIndex = 12
         Me.Label48.Text = "Number of Records in the Log"
         '
         'Label47
