@@ -29,40 +29,35 @@ Partial Public Class Melmeren
             ' any decoding is attempted.
             CommCount = 0
 
-            ' Val turns the byte into a number. Any value 0 to 255 fits back into the Byte. ID 0
-            ' matches no range below and no Case, so it only resets CommCount and may write a log
-            ' row.
-            gCmd = Val([sData](0))
+            ' ID 0 matches no range below and no Case, so it only resets CommCount and may write a
+            ' log row.
+            gCmd = [sData](0)
             ' And binds tighter than Or, so this reads as three ranges: 1–63, 160–191 and 224–254.
             ' IDs outside them, including 79 and 255, never fill dataValue, which then stays 0.
             ' Adding a four-byte ID outside these ranges means widening this test.
             If gCmd >= 1 And gCmd < 64 Or gCmd >= 160 And gCmd < 192 Or gCmd >= 224 And gCmd < 255 Then
                 'four byte data value
-                dataValue = Val([sData](4))
+                dataValue = [sData](4)
                 ' Bytes 1–4 form a little-endian unsigned value, with byte 4 the most significant.
                 ' For example, bytes 16, 39, 0, 0 give 39*256+16 = 10000. A Double holds the full
                 ' 0–4294967295 range without overflow.
                 dataValue = dataValue * 256
-                dataValue = dataValue + Val([sData](3))
+                dataValue = dataValue + [sData](3)
                 dataValue = dataValue * 256
-                dataValue = dataValue + Val([sData](2))
+                dataValue = dataValue + [sData](2)
                 dataValue = dataValue * 256
-                dataValue = dataValue + Val([sData](1))
+                dataValue = dataValue + [sData](1)
             End If
             'it this engine warning or shutdown, get the timestamp
             If gCmd = 79 Then
-                ' This local only exists inside this If block. Byte 1 is read into it and
-                ' discarded. The StartLogTime used when writing log rows further down is not this
-                ' variable.
-                Dim StartLogTime As Long
-                StartLogTime = Val([sData](1))  'we just ignore this
+                ' Byte 1 is not used.
                 ' Byte 2 is the record's state code, decoded into text under Case 79 below.
-                warningShutdownState = Val([sData](2))
+                warningShutdownState = [sData](2)
                 ' Bytes 3–5 form a 24-bit little-endian count of minutes. For example, bytes 44,
                 ' 1, 0 give 300 minutes.
-                warning_shutdown_timestamp = Val([sData](5))
-                warning_shutdown_timestamp = warning_shutdown_timestamp * 256 + Val([sData](4))
-                warning_shutdown_timestamp = warning_shutdown_timestamp * 256 + Val([sData](3))
+                warning_shutdown_timestamp = [sData](5)
+                warning_shutdown_timestamp = warning_shutdown_timestamp * 256 + [sData](4)
+                warning_shutdown_timestamp = warning_shutdown_timestamp * 256 + [sData](3)
                 'now convert into HH:MM
                 warning_shutdown_hours = warning_shutdown_timestamp \ 60
                 ' Integer division and Mod split the minutes. 300 gives 5 hours 0 minutes, and 125
@@ -177,7 +172,7 @@ Partial Public Class Melmeren
                     warningShutdownRecordCount = dataValue
                     ' The count is shown as the unit reports it. Nothing here ties it to the
                     ' number of lines in lstWarningShutdownRecords.
-                    txtNumRecordsInLog.Text = Val(warningShutdownRecordCount) 'Display Data
+                    txtNumRecordsInLog.Text = warningShutdownRecordCount 'Display Data
                 Case 37    'Calculated System Lambda Value
                     If IsNumeric(Lambda) = True Then
                         If Val(Lambda) * 1000 <> dataValue Then
