@@ -31,7 +31,7 @@ Partial Public Class Melmeren
 
     Private sData() As Byte = {0, 1, 2, 3, 4, 5}
 
-    Dim newCode As System.Text.Encoding = _
+    Dim portEncoding As System.Text.Encoding = _
 System.Text.Encoding.Default
 
 #End Region

@@ -109,7 +109,7 @@ Partial Public Class Melmeren
             MsgBox("You must select the active COM Ports before you can Start Communicating")
             Exit Sub
         End If
-        SerialPort1.Encoding = newCode
+        SerialPort1.Encoding = portEncoding
         SerialPort1.PortName = ListBox1.SelectedItem
         ' A port in use, or unplugged since Detect, can't be opened. The window then stays idle.
         Try
