@@ -189,12 +189,7 @@ FileError:
     ' flag is cleared and file 4 closed, so a later save can open it again.
     saveWarningShutdownLog = False
     If Err.Number <> 32755 Then MsgBox("File Error")
-    ' What the failed write left is still buffered, so the first close fails as well. Under Mono
-    ' the file number then stays taken until a second close.
-    On Error GoTo -1
-    On Error Resume Next
-    FileClose(4)
-    FileClose(4)
+    CloseAfterFailedWrite(4)
 
   End Sub
 
@@ -386,12 +381,18 @@ FileError:
     ' way logging is off and file 3 closed, so Start Logging can open it again.
     RecordData = False
     If Err.Number <> 32755 Then MsgBox("File Error")
-    ' Closed twice, as in the log save.
-    On Error GoTo -1
-    On Error Resume Next
-    FileClose(3)
-    FileClose(3)
+    CloseAfterFailedWrite(3)
 
+  End Sub
+
+  ''' <summary>
+  ''' Closes a file whose last write failed. What that write left is still buffered, so the first
+  ''' close fails as well, and under Mono the file number stays taken until a second close.
+  ''' </summary>
+  Private Sub CloseAfterFailedWrite(ByVal fileNumber As Integer)
+    On Error Resume Next
+    FileClose(fileNumber)
+    FileClose(fileNumber)
   End Sub
 
   Private Sub FinishLoggingToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinishLoggingToolStripMenuItem2.Click
@@ -399,11 +400,9 @@ FileError:
     ' RecordData is cleared before the file is closed, so it is never True here while file 3 is
     ' closed.
     RecordData = False
-    ' On a full disk the close can't write out the last row and fails. The log is closed all the
-    ' same, with a second close as after a failed log start.
-    On Error Resume Next
-    FileClose(3)
-    FileClose(3)
+    ' On a full disk the last row can't be written out, so the log is closed as after a failed
+    ' write.
+    CloseAfterFailedWrite(3)
 
     Me.StartLoggingToolStripMenuItem2.Enabled = True
     Me.FinishLoggingToolStripMenuItem2.Enabled = False
